@@ -119,9 +119,8 @@ Public Class InspectionViewer
             Return
         Else
             ' Proceed with the existing code to insert into the database
-            Dim connectionString1 As String = "Data Source=sql-server.example;Initial Catalog=M1_PRODUCTION;User ID=sa;Password=YOUR_PASSWORD"
             Dim insertQuery As String = "INSERT INTO uInspectionResults (uaaDimension1, uaaDimension2, uaaDimension3, uaaDimension4, uaaPartID, uaaJobOperationID, uaaJobID, uaaCreatedDate, uaaEmployeeID, uaaRev) VALUES (@Value1, @Value2, @Value3, @Value4, @PartNumber, @SeqNumber, @JobNumber, @CreatedDate, @EmpID, @RevIN)"
-            Using connection As New SqlConnection(connectionString1)
+            Using connection As New SqlConnection(connectionString)
                 Using insertCommand As New SqlCommand(insertQuery, connection)
                     ' A blank or whitespace-only box becomes NULL. Any other text is stored as
                     ' typed.
@@ -172,8 +171,6 @@ Public Class InspectionViewer
     ''' It does nothing if no link or file row is found.
     ''' </summary>
     Private Sub LoadPDF(ByVal partNumber As String, ByVal seqNumber As String)
-        Dim connectionString1 As String = "Data Source=sql-server.example;Initial Catalog=M1_PRODUCTION;User ID=sa;Password=YOUR_PASSWORD"
-
         ' Construct the SQL query to look up the document ID
         Dim query As String = "SELECT imoDocuments FROM PartOperations WHERE imoMethodID = @PartNumber AND imoMethodOperationID = @SeqNumber AND imoMethodRevisionID = (SELECT MAX(imoMethodRevisionID) FROM PartOperations WHERE imoMethodID = @PartNumber AND imoMethodOperationID = @SeqNumber)"
 
@@ -181,7 +178,7 @@ Public Class InspectionViewer
         Dim fileName As String = Nothing
         Dim fileType As String = Nothing
 
-        Using connection As New SqlConnection(connectionString1)
+        Using connection As New SqlConnection(connectionString)
             Using command As New SqlCommand(query, connection)
                 command.Parameters.AddWithValue("@PartNumber", partNumber)
                 command.Parameters.AddWithValue("@SeqNumber", seqNumber)
@@ -200,7 +197,7 @@ Public Class InspectionViewer
             ' Construct the SQL query to look up the file name and type based on the document ID
             Dim query2 As String = "SELECT xalFileName, xalType FROM DocumentLinks WHERE xalDocumentLinkID = CONVERT(INT, REPLACE(REPLACE(LTRIM(RTRIM(@DocumentId)), CHAR(13), ''), CHAR(10), ''))"
 
-            Using connection As New SqlConnection(connectionString1)
+            Using connection As New SqlConnection(connectionString)
                 Using command As New SqlCommand(query2, connection)
                     command.Parameters.AddWithValue("@DocumentId", documentId)
                     connection.Open()
