@@ -7,6 +7,10 @@ Namespace AxAcroPDFLib
 
         Public Property OcxState As System.Windows.Forms.AxHost.State
 
+        Public Sub New()
+            TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        End Sub
+
         Public Sub LoadFile(ByVal fileName As String)
             Text = fileName
         End Sub
