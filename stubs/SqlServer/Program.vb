@@ -182,7 +182,7 @@ Module Program
     End Function
 
     ' SQLite has no CONVERT: CONVERT(INT, x) becomes CAST(x AS INTEGER).
-    Friend Function Translate(sql As String) As String
+    Private Function Translate(sql As String) As String
         Dim convert As New Regex("CONVERT\s*\(\s*INT\s*,", RegexOptions.IgnoreCase)
         Dim found = convert.Match(sql)
         While found.Success
