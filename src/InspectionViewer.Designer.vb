@@ -132,7 +132,6 @@ Partial Class InspectionViewer
         'Dimension4
         '
         Me.Dimension4.AutoSize = True
-        Me.Dimension4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me._1025320_021BindingSource, "Comments", True))
         Me.Dimension4.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Dimension4.Location = New System.Drawing.Point(4, 310)
         Me.Dimension4.Name = "Dimension4"
@@ -193,7 +192,7 @@ Partial Class InspectionViewer
         '
         'UaaDimension4TextBox
         '
-        Me.UaaDimension4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UInspectionResultsBindingSource, "uaaDimension3", True))
+        Me.UaaDimension4TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UInspectionResultsBindingSource, "uaaDimension4", True))
         Me.UaaDimension4TextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UaaDimension4TextBox.Location = New System.Drawing.Point(8, 337)
         Me.UaaDimension4TextBox.Name = "UaaDimension4TextBox"
@@ -294,7 +293,6 @@ Partial Class InspectionViewer
         'TxtRevDate
         '
         Me.TxtRevDate.AutoSize = True
-        Me.TxtRevDate.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me._1025320_021BindingSource, "Comments", True))
         Me.TxtRevDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TxtRevDate.Location = New System.Drawing.Point(266, 631)
         Me.TxtRevDate.Name = "TxtRevDate"
@@ -305,7 +303,6 @@ Partial Class InspectionViewer
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me._1025320_021BindingSource, "Comments", True))
         Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.Location = New System.Drawing.Point(196, 631)
         Me.Label8.Name = "Label8"
@@ -316,7 +313,6 @@ Partial Class InspectionViewer
         'TxtRev
         '
         Me.TxtRev.AutoSize = True
-        Me.TxtRev.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me._1025320_021BindingSource, "Comments", True))
         Me.TxtRev.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TxtRev.Location = New System.Drawing.Point(44, 631)
         Me.TxtRev.Name = "TxtRev"
@@ -327,7 +323,6 @@ Partial Class InspectionViewer
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me._1025320_021BindingSource, "Comments", True))
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Location = New System.Drawing.Point(3, 631)
         Me.Label7.Name = "Label7"
@@ -338,7 +333,6 @@ Partial Class InspectionViewer
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me._1025320_021BindingSource, "Comments", True))
         Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(5, 454)
         Me.Label6.Name = "Label6"
@@ -359,7 +353,6 @@ Partial Class InspectionViewer
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me._1025320_021BindingSource, "Comments", True))
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(4, 425)
         Me.Label2.Name = "Label2"

@@ -78,6 +78,7 @@ Public Class Start
                     ' Cancelling keeps the whole application open.
                     e.Cancel = True
                 End If
+                myform.Dispose()
             End If
         End If
     End Sub

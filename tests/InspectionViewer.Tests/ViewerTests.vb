@@ -46,6 +46,14 @@ Public Class ViewerTests
                    Assert.Equal({True, True, False, False}, {viewer.UaaDimension1TextBox.Visible, viewer.UaaDimension2TextBox.Visible, viewer.UaaDimension3TextBox.Visible, viewer.UaaDimension4TextBox.Visible})
                    Assert.Equal({True, True, False, False}, {viewer.Dimension1.Visible, viewer.Dimension2.Visible, viewer.Dimension3.Visible, viewer.Dimension4.Visible})
                    Assert.Equal({"Every 5 pcs", "B", New DateTime(2024, 3, 1).ToString()}, {viewer.TxtFrequency.Text, viewer.TxtRev.Text, viewer.TxtRevDate.Text})
+
+                   ' Rows in the form's data sets reach only the boxes bound to their own columns.
+                   viewer.INSPECTIONDataSet._1025320_021.Add_1025320_021Row(10, "P-100", "", "", "", "Deburr first")
+                   viewer.M1_SANDBOXDataSet.uInspectionResults.AdduInspectionResultsRow("", "", "", "0.3", "0.4", "", "", "", "")
+                   Assert.Equal({"0.3", "0.4"}, {viewer.UaaDimension3TextBox.Text, viewer.UaaDimension4TextBox.Text})
+                   Assert.Equal({"Dimension4", "Inspection Report Frequency:", "Rev:", "Rev Date:", "B", New DateTime(2024, 3, 1).ToString()},
+                                {viewer.Dimension4.Text, viewer.Label2.Text, viewer.Label7.Text, viewer.Label8.Text, viewer.TxtRev.Text, viewer.TxtRevDate.Text})
+                   Assert.StartsWith("*Inspections must be completed", viewer.Label6.Text)
                End Sub)
     End Sub
 
