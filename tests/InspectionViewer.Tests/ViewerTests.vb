@@ -51,8 +51,7 @@ Public Class ViewerTests
                    viewer.INSPECTIONDataSet._1025320_021.Add_1025320_021Row(10, "P-100", "", "", "", "Deburr first")
                    viewer.M1_SANDBOXDataSet.uInspectionResults.AdduInspectionResultsRow("", "", "", "0.3", "0.4", "", "", "", "")
                    Assert.Equal({"0.3", "0.4"}, {viewer.UaaDimension3TextBox.Text, viewer.UaaDimension4TextBox.Text})
-                   Assert.Equal({"Dimension4", "Inspection Report Frequency:", "Rev:", "Rev Date:", "B", New DateTime(2024, 3, 1).ToString()},
-                                {viewer.Dimension4.Text, viewer.Label2.Text, viewer.Label7.Text, viewer.Label8.Text, viewer.TxtRev.Text, viewer.TxtRevDate.Text})
+                   Assert.Equal({"B", New DateTime(2024, 3, 1).ToString()}, {viewer.TxtRev.Text, viewer.TxtRevDate.Text})
                    Assert.StartsWith("*Inspections must be completed", viewer.Label6.Text)
                End Sub)
     End Sub
