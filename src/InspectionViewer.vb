@@ -88,7 +88,7 @@ Public Class InspectionViewer
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         If My.Settings.CanUserSave Then
-            SubmitButton(sender, e)
+            SubmitResults(sender, e)
         Else
             MessageBox.Show("Save has been disabled in view only mode.")
         End If
@@ -98,7 +98,7 @@ Public Class InspectionViewer
     ''' If all four boxes are blank, the whole application exits and nothing is saved. Otherwise one
     ''' row is inserted and the form closes.
     ''' </summary>
-    Private Sub SubmitButton(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SubmitResults(ByVal sender As Object, ByVal e As EventArgs)
 
         ' These are read again here, so the save uses the job, employee and assembly current at
         ' save time.
@@ -150,7 +150,7 @@ Public Class InspectionViewer
         Me.Close()
     End Sub
 
-    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub InspectionViewer_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         ' The Double results are rounded to Integer. With a width of 1309, 523.6 becomes 524 and
         ' 785.4 becomes 785, a total of 1309.
         Panel1.Width = Me.Width * 0.4 ' 40% of form width
