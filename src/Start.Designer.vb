@@ -27,13 +27,13 @@ Partial Class Start
         Me.TxtPartNumber = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.TxtSeqNumber = New System.Windows.Forms.TextBox()
-        Me.BtnSubmit = New System.Windows.Forms.Button()
+        Me.BtnViewOnly = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.AssemblyNumber = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
-        Me.VControl = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.BtnTestSubmit = New System.Windows.Forms.Button()
+        Me.VersionLabel = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.BtnViewWithSubmit = New System.Windows.Forms.Button()
         Me.BtnClear = New System.Windows.Forms.Button()
         Me.Panel1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
@@ -73,24 +73,24 @@ Partial Class Start
         Me.TxtSeqNumber.Size = New System.Drawing.Size(67, 20)
         Me.TxtSeqNumber.TabIndex = 1
         '
-        'BtnSubmit
+        'BtnViewOnly
         '
-        Me.BtnSubmit.Location = New System.Drawing.Point(17, 181)
-        Me.BtnSubmit.Name = "BtnSubmit"
-        Me.BtnSubmit.Size = New System.Drawing.Size(241, 23)
-        Me.BtnSubmit.TabIndex = 3
-        Me.BtnSubmit.Text = "View Instructions Only"
-        Me.BtnSubmit.UseVisualStyleBackColor = True
+        Me.BtnViewOnly.Location = New System.Drawing.Point(17, 181)
+        Me.BtnViewOnly.Name = "BtnViewOnly"
+        Me.BtnViewOnly.Size = New System.Drawing.Size(241, 23)
+        Me.BtnViewOnly.TabIndex = 3
+        Me.BtnViewOnly.Text = "View Instructions Only"
+        Me.BtnViewOnly.UseVisualStyleBackColor = True
         '
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.AssemblyNumber)
         Me.Panel1.Controls.Add(Me.Label3)
         Me.Panel1.Controls.Add(Me.StatusStrip1)
-        Me.Panel1.Controls.Add(Me.BtnTestSubmit)
+        Me.Panel1.Controls.Add(Me.BtnViewWithSubmit)
         Me.Panel1.Controls.Add(Me.BtnClear)
         Me.Panel1.Controls.Add(Me.Label1)
-        Me.Panel1.Controls.Add(Me.BtnSubmit)
+        Me.Panel1.Controls.Add(Me.BtnViewOnly)
         Me.Panel1.Controls.Add(Me.TxtPartNumber)
         Me.Panel1.Controls.Add(Me.TxtSeqNumber)
         Me.Panel1.Controls.Add(Me.Label2)
@@ -119,27 +119,27 @@ Partial Class Start
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VControl})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VersionLabel})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 256)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(291, 22)
         Me.StatusStrip1.TabIndex = 8
         Me.StatusStrip1.Text = "StatusStrip1"
         '
-        'VControl
+        'VersionLabel
         '
-        Me.VControl.Name = "VControl"
-        Me.VControl.Size = New System.Drawing.Size(119, 17)
-        Me.VControl.Text = "ToolStripStatusLabel1"
+        Me.VersionLabel.Name = "VersionLabel"
+        Me.VersionLabel.Size = New System.Drawing.Size(119, 17)
+        Me.VersionLabel.Text = "ToolStripStatusLabel1"
         '
-        'BtnTestSubmit
+        'BtnViewWithSubmit
         '
-        Me.BtnTestSubmit.Location = New System.Drawing.Point(17, 210)
-        Me.BtnTestSubmit.Name = "BtnTestSubmit"
-        Me.BtnTestSubmit.Size = New System.Drawing.Size(241, 23)
-        Me.BtnTestSubmit.TabIndex = 4
-        Me.BtnTestSubmit.Text = "View Instructions w/ Submit"
-        Me.BtnTestSubmit.UseVisualStyleBackColor = True
+        Me.BtnViewWithSubmit.Location = New System.Drawing.Point(17, 210)
+        Me.BtnViewWithSubmit.Name = "BtnViewWithSubmit"
+        Me.BtnViewWithSubmit.Size = New System.Drawing.Size(241, 23)
+        Me.BtnViewWithSubmit.TabIndex = 4
+        Me.BtnViewWithSubmit.Text = "View Instructions w/ Submit"
+        Me.BtnViewWithSubmit.UseVisualStyleBackColor = True
         '
         'BtnClear
         '
@@ -152,7 +152,7 @@ Partial Class Start
         '
         'Start
         '
-        Me.AcceptButton = Me.BtnSubmit
+        Me.AcceptButton = Me.BtnViewOnly
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(291, 278)
@@ -174,12 +174,12 @@ Partial Class Start
     Friend WithEvents TxtPartNumber As TextBox
     Friend WithEvents Label2 As Label
     Friend WithEvents TxtSeqNumber As TextBox
-    Friend WithEvents BtnSubmit As Button
+    Friend WithEvents BtnViewOnly As Button
     Friend WithEvents Panel1 As Panel
     Friend WithEvents BtnClear As Button
-    Friend WithEvents BtnTestSubmit As Button
+    Friend WithEvents BtnViewWithSubmit As Button
     Friend WithEvents AssemblyNumber As TextBox
     Friend WithEvents Label3 As Label
     Friend WithEvents StatusStrip1 As StatusStrip
-    Friend WithEvents VControl As ToolStripStatusLabel
+    Friend WithEvents VersionLabel As ToolStripStatusLabel
 End Class

@@ -7,7 +7,7 @@ Public Class Start
     Private Sub Start_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Reset on every load so a True saved by an earlier run is not carried into this one.
         My.Settings.CanUserSave = False    'ALWAYS SET TO FALSE!!!!!
-        VControl.Text = My.Settings.Version
+        VersionLabel.Text = My.Settings.Version
         TxtPartNumber.Focus()
 
     End Sub
@@ -19,12 +19,12 @@ Public Class Start
 
     End Sub
 
-    Private Sub BtnSubmit_Click(sender As Object, e As EventArgs) Handles BtnSubmit.Click
+    Private Sub BtnViewOnly_Click(sender As Object, e As EventArgs) Handles BtnViewOnly.Click
         GlobalVars.PartNumber = TxtPartNumber.Text
         GlobalVars.SeqNumber = TxtSeqNumber.Text
         GlobalVars.PartAsm = AssemblyNumber.Text
 
-        'This will tell the Mains_Form if the user can save information
+        'This will tell InspectionViewer if the user can save information
         My.Settings.CanUserSave = False
 
         ' Assembly number is optional. GlobalVars are already written even when a check fails.
@@ -52,23 +52,22 @@ Public Class Start
     ''' <summary>
     ''' Unlike the read-only button, this path does not check for empty fields.
     ''' </summary>
-    Private Sub BtnTestSubmit_Click(sender As Object, e As EventArgs) Handles BtnTestSubmit.Click
+    Private Sub BtnViewWithSubmit_Click(sender As Object, e As EventArgs) Handles BtnViewWithSubmit.Click
         GlobalVars.PartNumber = TxtPartNumber.Text
         GlobalVars.SeqNumber = TxtSeqNumber.Text
         GlobalVars.PartAsm = AssemblyNumber.Text
 
-        'This will tell the Mains_Form if the user can save information
+        'This will tell InspectionViewer if the user can save information
         My.Settings.CanUserSave = True
 
         Submit.Show()
     End Sub
 
     Dim isClosing As Boolean = False
-    Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Start_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Not isClosing Then
-            Dim MySavedDecision As Boolean = My.Settings.ExitConfirmation
             ' True means the user turned the exit prompt off, so exit without asking.
-            If MySavedDecision Then
+            If My.Settings.ExitConfirmation Then
                 PerformExitTasks()
             Else
                 Dim myform = New ExitConfirmationForm

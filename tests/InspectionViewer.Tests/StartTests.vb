@@ -12,7 +12,7 @@ Public Class StartTests
                    MySettings.Default.CanUserSave = True
                    Dim start = MyProject.Forms.Start
                    start.Show()
-                   Assert.Equal("Version 1.0", start.VControl.Text)
+                   Assert.Equal("Version 1.0", start.VersionLabel.Text)
                    Assert.False(MySettings.Default.CanUserSave)
                End Sub)
     End Sub
@@ -36,10 +36,10 @@ Public Class StartTests
                    Dim start = MyProject.Forms.Start
                    start.Show()
                    start.TxtSeqNumber.Text = "10"
-                   Assert.Equal({"Part number is required."}, Ui.Dialogs(AddressOf start.BtnSubmit.PerformClick))
+                   Assert.Equal({"Part number is required."}, Ui.Dialogs(AddressOf start.BtnViewOnly.PerformClick))
                    start.TxtPartNumber.Text = "P-100"
                    start.TxtSeqNumber.Text = " "
-                   Assert.Equal({"Sequence number is required."}, Ui.Dialogs(AddressOf start.BtnSubmit.PerformClick))
+                   Assert.Equal({"Sequence number is required."}, Ui.Dialogs(AddressOf start.BtnViewOnly.PerformClick))
                    Assert.Equal({"Start"}, Ui.OpenForms())
                End Sub)
     End Sub
@@ -50,7 +50,7 @@ Public Class StartTests
                    MySettings.Default.ExitConfirmation = False
                    Dim start = MyProject.Forms.Start
                    start.Show()
-                   start.BtnTestSubmit.PerformClick()
+                   start.BtnViewWithSubmit.PerformClick()
                    Dim answerNo = Sub(dialog As Form) CType(dialog, ExitConfirmationForm).BtnNo.PerformClick()
                    Assert.Equal({"ExitConfirmationForm"}, Ui.Dialogs(AddressOf start.Close, answerNo))
                    Assert.Equal({"Start", "Submit"}, Ui.OpenForms())

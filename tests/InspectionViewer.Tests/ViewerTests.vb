@@ -25,14 +25,14 @@ Public Class ViewerTests
         start.TxtSeqNumber.Text = operation
         start.AssemblyNumber.Text = "1"
         If withSubmit Then
-            start.BtnTestSubmit.PerformClick()
+            start.BtnViewWithSubmit.PerformClick()
             Dim submit = MyProject.Forms.Submit
             submit.TxtJobNumber.Text = "J-55"
             submit.TxtEmpNumber.Text = "E-7"
             submit.TxtJobRev.Text = "3"
             submit.BtnSubmit.PerformClick()
         Else
-            start.BtnSubmit.PerformClick()
+            start.BtnViewOnly.PerformClick()
         End If
         Return MyProject.Forms.InspectionViewer
     End Function
